@@ -254,9 +254,6 @@ Public Class Form1
             score += 1
             lblScore.Text = "Score: " & CStr(score)
 
-            ' The bar is updated before health is lowered, so it shows the value from before this
-            ' apple. Health is never below 0 here, so the value stays in range.
-            pBarHealth.Value = health
             If health > 0 Then
                 ' Int(Rnd() * stageX) + 1 gives 1 to stageX. The retry keeps only multiples of 50,
                 ' so with stageX = 1200 the result is one of 50, 100, ..., 1200. Column and row 0
@@ -270,6 +267,8 @@ Public Class Form1
                     appleY = Int(Rnd() * stageY) + 1
                 Loop
                 health -= 1
+                ' Set after health is lowered, so the bar shows the health left. It is never below 0.
+                pBarHealth.Value = health
                 picApple.Location = New Point(appleX, appleY)
             Else
                 ' Cause 2 means an apple was eaten with health already at 0.

@@ -176,7 +176,7 @@ Public Class GameTests
         Assert.Equal(New Point(650, 250), board.picSnake.Location)
         Assert.Equal(1, score)
         Assert.Equal("Score: 1", board.lblScore.Text)
-        Assert.Equal(4, board.pBarHealth.Value)
+        Assert.Equal(3, board.pBarHealth.Value)
         Dim apple = board.picApple.Location
         Assert.True(apple.X Mod 50 = 0 And apple.Y Mod 50 = 0)
         Assert.InRange(apple.X, 50, 1200)
@@ -184,7 +184,7 @@ Public Class GameTests
         Assert.Equal(Color.Lime, board.picBody1.BackColor)
         Assert.Equal(New Point(650, 200), board.picBody1.Location)
         Eat(board, board.picApple, board.picChicken)
-        Assert.Equal(3, board.pBarHealth.Value)
+        Assert.Equal(2, board.pBarHealth.Value)
     End Sub
 
     <Fact>
@@ -231,7 +231,7 @@ Public Class GameTests
         For apples = 1 To 4
             Eat(board, board.picApple, board.picChicken)
         Next
-        Assert.Equal(1, board.pBarHealth.Value)
+        Assert.Equal(0, board.pBarHealth.Value)
         Assert.False(board.IsDisposed)
         Eat(board, board.picApple, board.picChicken)
         Assert.True(board.IsDisposed)
