@@ -401,10 +401,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles Me.KeyDown even though the name mentions GroupBox1. A turn straight back onto the
-    ''' current direction is ignored. At most one turn is accepted per move.
+    ''' A turn straight back onto the current direction is ignored. At most one turn is accepted per
+    ''' move.
     ''' </summary>
-    Private Sub GroupBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 ' Escape flips active. Pausing resets the countdown to 3, and Timer2 then greys

@@ -26,7 +26,7 @@ Public Class GameTests
     ''' <summary>Presses a key on the board and says whether the board took it as a turn.</summary>
     Private Shared Function Press(board As Form1, key As Keys) As Boolean
         Dim e As New KeyEventArgs(key)
-        Handler(board, "GroupBox1_KeyDown", e)
+        Handler(board, "Form1_KeyDown", e)
         Return e.Handled
     End Function
 
