@@ -252,7 +252,7 @@ Public Class Form1
         '
         If appleX = snakeX And appleY = snakeY Then
             score += 1
-            lblScore.Text = "Score: " & CStr(score)
+            lblScore.Text = "Score: " & score
 
             If health > 0 Then
                 ' Int(Rnd() * stageX) + 1 gives 1 to stageX. The retry keeps only multiples of 50,
@@ -284,7 +284,7 @@ Public Class Form1
         '
         If chickenX = snakeX And chickenY = snakeY Then
             score += 1
-            lblScore.Text = "Score: " & CStr(score)
+            lblScore.Text = "Score: " & score
             health += 1
             ' The check comes before pBarHealth.Value is set. The bar's Maximum is 8, and a
             ' ProgressBar throws ArgumentOutOfRangeException for a value above it. Reaching 9 ends
