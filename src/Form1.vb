@@ -497,7 +497,7 @@ Public Class Form1
         stageX = GroupBox1.Size.Width
         stageY = GroupBox1.Size.Height
         score = 0
-        pBarHealth.Value = 4
+        pBarHealth.Value = health
     End Sub
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
