@@ -26,7 +26,7 @@ Public Class Form1
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         '
         'Move
-        'en kopp√≠era af hausinum
+        'en koppíera af hausinum
         '
         stageX = GroupBox1.Size.Width - 50
         ' Both limits are the board size less one 50 px cell. A 1250 x 700 board gives 1200 x 650
@@ -209,7 +209,7 @@ Public Class Form1
         picSnake.Location = New Point(snakeX, snakeY)
         '
         'Veggir og Snertingar
-        'fyrir l√≠kama
+        'fyrir líkama
         '
         If snakeX < 0 Or snakeX > stageX Or snakeY < 0 Or snakeY > stageY Then
             ' The move timer is stopped before closing so no further tick runs on this board.
@@ -280,7 +280,7 @@ Public Class Form1
         End If
         '
         'Veggir og Snertingar
-        'fyrir kj√∫kling
+        'fyrir kjúkling
         '
         If chickenX = snakeX And chickenY = snakeY Then
             score += 1
@@ -308,7 +308,7 @@ Public Class Form1
             End If
         End If
         '
-        'telja og s√Ωna l√≠kamann
+        'telja og sýna líkamann
         '
         If score >= 1 Then
             ' Body cells start silver at a fixed spot. Each one turns lime and follows its stored
